@@ -4,12 +4,14 @@ Public Class FrmRegistrationForm
 
     'Reads the copy's registration; the first run stores the demo's start date.
     Public Sub _Load()
-        If My.Computer.Registry.GetValue(RegKey, "DemoStart", Nothing) Is Nothing Then
-            My.Computer.Registry.SetValue(RegKey, "DemoStart", Now.ToString("s"))
+        Dim demoStart As Object = My.Computer.Registry.GetValue(RegKey, "DemoStart", Nothing)
+        If demoStart Is Nothing Then
+            demoStart = Now.ToString("s")
+            My.Computer.Registry.SetValue(RegKey, "DemoStart", demoStart)
         End If
         AppStatus = 1
         Accept(My.Computer.Registry.GetValue(RegKey, "LicenceKey", ""))
-        IsDemoOver = AppStatus <> 0 AndAlso Now > Date.Parse(My.Computer.Registry.GetValue(RegKey, "DemoStart", "")).AddDays(30)
+        IsDemoOver = AppStatus <> 0 AndAlso Now > Date.Parse(demoStart).AddDays(30)
     End Sub
 
     Private Sub btnRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRegister.Click
